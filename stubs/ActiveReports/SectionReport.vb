@@ -22,7 +22,7 @@ Namespace GrapeCity.ActiveReports
     End Class
 
     Public Class SectionReport
-        Implements System.ComponentModel.ISupportInitialize, IDisposable
+        Implements System.ComponentModel.ISupportInitialize
 
         Public Class FetchEventArgs
             Inherits EventArgs
@@ -95,10 +95,6 @@ Namespace GrapeCity.ActiveReports
         End Sub
 
         Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
-        End Sub
-
-        Public Sub Dispose() Implements IDisposable.Dispose
-            Dispose(True)
         End Sub
 
         Protected Overridable Sub Dispose(disposing As Boolean)
