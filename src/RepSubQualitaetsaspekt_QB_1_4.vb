@@ -73,7 +73,7 @@ Public Class RepSubQualitaetsaspekt_QB_1_4
             End If
 
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 

@@ -31,7 +31,7 @@ Public Class RepSubQualitaetsaspekt_QB_6
             Dim _repSubSubDaten As RepSubSubDaten_QB_6 = New RepSubSubDaten_QB_6(_listDialogControl_NiT, _listDialogControl_MuF)
             SubReport1.Report = _repSubSubDaten
         Catch ex As Exception
-
+            Throw
         End Try
     End Sub
 

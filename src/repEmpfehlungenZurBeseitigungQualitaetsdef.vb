@@ -143,7 +143,7 @@ Public Class repEmpfehlungenZurBeseitigungQualitaetsdef
     Private Function CreateAnonymousClassQ_M_1_4(dialogName As String) As List(Of AnonymousClassQ)
         Return _listAnonClassQ_1_4.FindAll(Function(x) x.DialogName = dialogName And
                                                            x.ControlName Like "txtMassnahme*" And
-                                                           x.Value IsNot String.Empty).OrderBy(Function(y) Helper.PadNumbers(y.ControlName)).OrderBy(Function(z) Helper.PadNumbers(z.AnonymizationText)).ToList
+                                                           x.Value <> String.Empty).OrderBy(Function(y) Helper.PadNumbers(y.ControlName)).OrderBy(Function(z) Helper.PadNumbers(z.AnonymizationText)).ToList
     End Function
 
     ''' <summary>
