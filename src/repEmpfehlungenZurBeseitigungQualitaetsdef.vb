@@ -341,31 +341,31 @@ Public Class repEmpfehlungenZurBeseitigungQualitaetsdef
         ' Area 5 rows receive no pre-filtered list, so the filtering rules above do not apply to
         ' them.
         Dim report As New RepSubQualitaetsaspekt_QB_5("Row 5.1", _methods, _anonClassI_PbB, Frage_5_1_S_2019)
-        SubQualitaetsaspekt_5_1.report = report
+        SubQualitaetsaspekt_5_1.Report = report
         '----------------------------------------------------------
     End Sub
 
     Private Sub CreateRow_5_2()
         Dim report As New RepSubQualitaetsaspekt_QB_5("Row 5.2", _methods, _anonClassI_PbB, Frage_5_2_S_2019)
-        SubQualitaetsaspekt_5_2.report = report
+        SubQualitaetsaspekt_5_2.Report = report
         '----------------------------------------------------------
     End Sub
 
     Private Sub CreateRow_5_3()
         Dim report As New RepSubQualitaetsaspekt_QB_5("Row 5.3", _methods, _anonClassI_PbB, Frage_5_3_S_2019)
-        SubQualitaetsaspekt_5_3.report = report
+        SubQualitaetsaspekt_5_3.Report = report
         '----------------------------------------------------------
     End Sub
 
     Private Sub CreateRow_5_4()
         Dim report As New RepSubQualitaetsaspekt_QB_5("Row 5.4", _methods, _anonClassI_PbB, Frage_5_4_S_2019)
-        SubQualitaetsaspekt_5_4.report = report
+        SubQualitaetsaspekt_5_4.Report = report
         '----------------------------------------------------------
     End Sub
 
     Private Sub CreateRow_5_5()
         Dim report As New RepSubQualitaetsaspekt_QB_5("Row 5.5", _methods, _anonClassI_PbB, Frage_5_5_S_2019)
-        SubQualitaetsaspekt_5_5.report = report
+        SubQualitaetsaspekt_5_5.Report = report
         '----------------------------------------------------------
     End Sub
 
