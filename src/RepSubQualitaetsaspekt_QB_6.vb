@@ -28,8 +28,7 @@ Public Class RepSubQualitaetsaspekt_QB_6
 
             Me.txtQualitaetsaspekt.Text = _text
 
-            Dim _repSubSubDaten As RepSubSubDaten_QB_6 = New RepSubSubDaten_QB_6(_listDialogControl_NiT, _listDialogControl_MuF)
-            SubReport1.Report = _repSubSubDaten
+            SubReport1.Report = New RepSubSubDaten_QB_6(_listDialogControl_NiT, _listDialogControl_MuF)
         Catch ex As Exception
             Throw
         End Try

@@ -25,13 +25,11 @@ Public Class RepSubSubDaten_QB_1_4
 
             txtPersonenerkennung.Text = _listAnonClass_M(_counter).AnonymizationText
 
-            Dim _controlName As String = _listAnonClass_M(_counter).ControlName
-
             txtBewertung.Text = String.Empty
             txtMassnahme.Text = _listAnonClass_M(_counter).Value
 
             ' Drops the first 12 characters; a shorter ControlName throws here.
-            Dim _name As String = _controlName.Substring(12).ToString()
+            Dim _name As String = _listAnonClass_M(_counter).ControlName.Substring(12)
 
             ' Finds the deadline with the same suffix and person; with no match ?. leaves it
             ' Nothing.

@@ -21,7 +21,7 @@ Public Class RepSubSubDaten_QB_2_5
 
             ' Everything after the first 12 characters of ControlName; shorter names throw. The
             ' suffix pairs this measure with the "cboFrist" entry of the same suffix.
-            Dim ind As String = _listAnonClassQ_M.Item(_counter).ControlName.Substring(12).ToString
+            Dim ind As String = _listAnonClassQ_M.Item(_counter).ControlName.Substring(12)
 
             'SONDERFALL! -> Frist bei Massnahmen muss vor den eigentlichen Massnahmen instanziiert werden. Daher wird hier nicht die Liste mit den Massnahmen nach der Frist durchsucht, 
             'sondern in der MassnahmeUndFristListe ...

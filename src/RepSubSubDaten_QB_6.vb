@@ -29,7 +29,7 @@ Public Class RepSubSubDaten_QB_6
 
             ' In dieser Schleife werden die nächsten beiden Listen bearbeitet, sie dienen um zu sehen wieviele Maßnahmen
             ' vorhanden sind um dementsprechend die Anzahl der Felder in der Tabelle bestimmen zu können
-            Dim currentRowName As String = _listDialogControl_NiT(_zaehler).ControlName.Substring(9).ToString
+            Dim currentRowName As String = _listDialogControl_NiT(_zaehler).ControlName.Substring(9)
             ' The first nine characters of the NiT control name are cut off, and the rest is the
             ' row key that pairs it with the MuF controls "txtMassnahme" + key and "cboFrist" +
             ' key. A name shorter than nine characters throws. A missing match leaves the cell
